@@ -216,14 +216,15 @@ Public Class frmMain
                     Select Case arrLine(0)
 
                         Case VERSION_INDEX_KEY
-                            ' Lines with extra tokens or a non-numeric value are skipped. A key
-                            ' that appears again overrides the earlier one.
+                            ' Lines with extra tokens, a non-numeric value or one outside the
+                            ' control's Minimum..Maximum (the designer sets this one's Maximum to 1)
+                            ' are skipped. A key that appears again overrides the earlier one.
                             If arrLine.Length = 2 Then
-                                If Not IsNumeric(arrLine(1)) Then
+                                If Not IsNumeric(arrLine(1)) OrElse _
+                                   CDec(arrLine(1)) < nudVersionIndex.Minimum OrElse _
+                                   CDec(arrLine(1)) > nudVersionIndex.Maximum Then
                                     Continue While
                                 End If
-                                ' NumericUpDown rejects values outside Minimum..Maximum, and the
-                                ' designer sets this control's Maximum to 1.
                                 nudVersionIndex.Value = CDec(arrLine(1))
                                 chkVersionIndex.Checked = True
                             End If
@@ -244,7 +245,9 @@ Public Class frmMain
 
                         Case SERVER_INDEX_KEY
                             If arrLine.Length = 2 Then
-                                If Not IsNumeric(arrLine(1)) Then
+                                If Not IsNumeric(arrLine(1)) OrElse _
+                                   CDec(arrLine(1)) < nudServerIndex.Minimum OrElse _
+                                   CDec(arrLine(1)) > nudServerIndex.Maximum Then
                                     Continue While
                                 End If
                                 nudServerIndex.Value = CDec(arrLine(1))

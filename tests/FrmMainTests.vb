@@ -118,10 +118,10 @@ Public Class FrmMainTests
     End Sub
 
     <Fact>
-    Public Sub Load_SkipsCommentsAndMalformedLines_LaterKeyStands()
+    Public Sub Load_SkipsCommentsMalformedLinesAndOutOfRange_LaterKeyStands()
         Open("# server_index 9", "' frost_option 1", "// version_index 1", "| use_32bit_client", "^ server_index 9", "", "   ",
-             "server_index 2", "server_index    5", "server_index 3 4", "server_index four",
-             "frost_option 8 8", "use_32bit_client 1", "version_index" & vbTab & "  1")
+             "server_index 2", "server_index 101", "server_index    5", "server_index 3 4", "server_index four",
+             "frost_option 8 8", "use_32bit_client 1", "version_index 2", "version_index -1", "version_index" & vbTab & "  1")
         Assert.Equal(5D, form.nudServerIndex.Value)
         Assert.False(form.chkFrostOptions.Checked)
         Assert.False(form.chkUse32bitClient.Checked)
