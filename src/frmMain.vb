@@ -183,82 +183,81 @@ Public Class frmMain
 
     Private Sub frmMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         If File.Exists(CONFIG_FILE_NAME) Then
-            Dim ReadFromFile As StreamReader
-            ReadFromFile = New StreamReader(CONFIG_FILE_NAME)
-            While ReadFromFile.EndOfStream = False
-                Dim line = ReadFromFile.ReadLine
-                Dim arrLine() As String
+            Using ReadFromFile As New StreamReader(CONFIG_FILE_NAME)
+                While ReadFromFile.EndOfStream = False
+                    Dim line = ReadFromFile.ReadLine
+                    Dim arrLine() As String
 
-                'check comment 
-                line = line.Trim
-                ' A nonzero length counts as True, so blank and whitespace-only lines are skipped.
-                If line.Length Then
-                    If line.StartsWith("'") Or _
-                       line.StartsWith("#") Or _
-                       line.StartsWith("//") Or _
-                       line.StartsWith("|") Or _
-                       line.StartsWith("^") Then
+                    'check comment 
+                    line = line.Trim
+                    ' A nonzero length counts as True, so blank and whitespace-only lines are skipped.
+                    If line.Length Then
+                        If line.StartsWith("'") Or _
+                           line.StartsWith("#") Or _
+                           line.StartsWith("//") Or _
+                           line.StartsWith("|") Or _
+                           line.StartsWith("^") Then
 
-                        'comment line, continue
-                        Continue While
+                            'comment line, continue
+                            Continue While
+                        End If
+                        ' Tabs become spaces and runs of spaces shrink to one, so Split gives exactly
+                        ' key and value. For example, "server_index<tab>  2" becomes "server_index 2",
+                        ' which is 2 parts.
+                        line = line.Replace(vbTab, " ")
+
+                        While line.IndexOf("  ") >= 0
+                            line = line.Replace("  ", " ")
+                        End While
+
+                        arrLine = line.Split(" ")
+
+                        Select Case arrLine(0)
+
+                            Case VERSION_INDEX_KEY
+                                ' Lines with extra tokens, a non-numeric value or one outside the
+                                ' control's Minimum..Maximum (the designer sets this one's Maximum to 1)
+                                ' are skipped. A key that appears again overrides the earlier one.
+                                If arrLine.Length = 2 Then
+                                    If Not IsNumeric(arrLine(1)) OrElse _
+                                       CDec(arrLine(1)) < nudVersionIndex.Minimum OrElse _
+                                       CDec(arrLine(1)) > nudVersionIndex.Maximum Then
+                                        Continue While
+                                    End If
+                                    nudVersionIndex.Value = CDec(arrLine(1))
+                                    chkVersionIndex.Checked = True
+                                End If
+
+                            Case FROST_OPTION_KEY
+                                If arrLine.Length = 2 Then
+                                    If Not IsNumeric(arrLine(1)) Then
+                                        Continue While
+                                    End If
+                                    SetFrostOptions(CInt(arrLine(1)))
+                                    chkFrostOptions.Checked = True
+                                End If
+
+                            Case USE_32BIT_KEY
+                                If arrLine.Length = 1 Then
+                                    chkUse32bitClient.Checked = True
+                                End If
+
+                            Case SERVER_INDEX_KEY
+                                If arrLine.Length = 2 Then
+                                    If Not IsNumeric(arrLine(1)) OrElse _
+                                       CDec(arrLine(1)) < nudServerIndex.Minimum OrElse _
+                                       CDec(arrLine(1)) > nudServerIndex.Maximum Then
+                                        Continue While
+                                    End If
+                                    nudServerIndex.Value = CDec(arrLine(1))
+                                    chkServerIndex.Checked = True
+                                End If
+
+                        End Select
+
                     End If
-                    ' Tabs become spaces and runs of spaces shrink to one, so Split gives exactly
-                    ' key and value. For example, "server_index<tab>  2" becomes "server_index 2",
-                    ' which is 2 parts.
-                    line = line.Replace(vbTab, " ")
-
-                    While line.IndexOf("  ") >= 0
-                        line = line.Replace("  ", " ")
-                    End While
-
-                    arrLine = line.Split(" ")
-
-                    Select Case arrLine(0)
-
-                        Case VERSION_INDEX_KEY
-                            ' Lines with extra tokens, a non-numeric value or one outside the
-                            ' control's Minimum..Maximum (the designer sets this one's Maximum to 1)
-                            ' are skipped. A key that appears again overrides the earlier one.
-                            If arrLine.Length = 2 Then
-                                If Not IsNumeric(arrLine(1)) OrElse _
-                                   CDec(arrLine(1)) < nudVersionIndex.Minimum OrElse _
-                                   CDec(arrLine(1)) > nudVersionIndex.Maximum Then
-                                    Continue While
-                                End If
-                                nudVersionIndex.Value = CDec(arrLine(1))
-                                chkVersionIndex.Checked = True
-                            End If
-
-                        Case FROST_OPTION_KEY
-                            If arrLine.Length = 2 Then
-                                If Not IsNumeric(arrLine(1)) Then
-                                    Continue While
-                                End If
-                                SetFrostOptions(CInt(arrLine(1)))
-                                chkFrostOptions.Checked = True
-                            End If
-
-                        Case USE_32BIT_KEY
-                            If arrLine.Length = 1 Then
-                                chkUse32bitClient.Checked = True
-                            End If
-
-                        Case SERVER_INDEX_KEY
-                            If arrLine.Length = 2 Then
-                                If Not IsNumeric(arrLine(1)) OrElse _
-                                   CDec(arrLine(1)) < nudServerIndex.Minimum OrElse _
-                                   CDec(arrLine(1)) > nudServerIndex.Maximum Then
-                                    Continue While
-                                End If
-                                nudServerIndex.Value = CDec(arrLine(1))
-                                chkServerIndex.Checked = True
-                            End If
-
-                    End Select
-
-                End If
-            End While
-            ReadFromFile.Close()
+                End While
+            End Using
 
         End If
 
