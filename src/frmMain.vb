@@ -29,7 +29,7 @@ Public Class frmMain
 
 #Region "Auto property"
 
-        Public Property Loacation As Point
+        Public Property Location As Point
 
         Public Property Control As Control
 
@@ -38,7 +38,7 @@ Public Class frmMain
 #Region "Constructor"
 
         Public Sub New(ByVal locationInit As Point, ByRef controlInit As Control)
-            Loacation = locationInit
+            Location = locationInit
             Control = controlInit
         End Sub
 
@@ -50,10 +50,10 @@ Public Class frmMain
             Implements System.IComparable(Of FrostConfigs.frmMain.ControlWLocation).CompareTo
 
             ' Orders by row, then column. A label at (8,16) comes before a checkbox at (132,19).
-            If Me.Loacation.Y = other.Loacation.Y Then   'Same line
-                Return Me.Loacation.X.CompareTo(other.Loacation.X)
+            If Me.Location.Y = other.Location.Y Then   'Same line
+                Return Me.Location.X.CompareTo(other.Location.X)
             Else
-                Return Me.Loacation.Y.CompareTo(other.Loacation.Y)
+                Return Me.Location.Y.CompareTo(other.Location.Y)
             End If
         End Function
 
