@@ -219,9 +219,7 @@ Public Class frmMain
                                 ' control's Minimum..Maximum (the designer sets this one's Maximum to 1)
                                 ' are skipped. A key that appears again overrides the earlier one.
                                 If arrLine.Length = 2 Then
-                                    If Not IsNumeric(arrLine(1)) OrElse _
-                                       CDec(arrLine(1)) < nudVersionIndex.Minimum OrElse _
-                                       CDec(arrLine(1)) > nudVersionIndex.Maximum Then
+                                    If Not IsInRange(arrLine(1), nudVersionIndex) Then
                                         Continue While
                                     End If
                                     nudVersionIndex.Value = CDec(arrLine(1))
@@ -244,9 +242,7 @@ Public Class frmMain
 
                             Case SERVER_INDEX_KEY
                                 If arrLine.Length = 2 Then
-                                    If Not IsNumeric(arrLine(1)) OrElse _
-                                       CDec(arrLine(1)) < nudServerIndex.Minimum OrElse _
-                                       CDec(arrLine(1)) > nudServerIndex.Maximum Then
+                                    If Not IsInRange(arrLine(1), nudServerIndex) Then
                                         Continue While
                                     End If
                                     nudServerIndex.Value = CDec(arrLine(1))
@@ -275,6 +271,13 @@ Public Class frmMain
     Handles chkServerIndex.CheckedChanged, chkVersionIndex.CheckedChanged, chkUse32bitClient.CheckedChanged, chkFrostOptions.CheckedChanged
         CheckedChanged()
     End Sub
+
+    ''' <summary>
+    ''' True when value is a number within the control's Minimum..Maximum, which NumericUpDown.Value accepts.
+    ''' </summary>
+    Private Function IsInRange(ByVal value As String, ByVal control As NumericUpDown) As Boolean
+        Return IsNumeric(value) AndAlso CDec(value) >= control.Minimum AndAlso CDec(value) <= control.Maximum
+    End Function
 
     Private Sub CheckedChanged()
         gbFrostOptions.Enabled = chkFrostOptions.Checked
